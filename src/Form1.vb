@@ -1,0 +1,583 @@
+''' <summary>
+''' Tree of sections on the left, items in the middle, details and the value box on the right. root
+''' and Obje carry the current selection between the handlers.
+''' </summary>
+Public Class Form1
+    ''' <summary>
+    ''' Current section name, used in registry value names. It is Nothing when no section is chosen,
+    ''' or "Nothing Selected..." once the Lazy timer has run. Declared without a type, so it is an
+    ''' Object and its comparisons are late-bound.
+    ''' </summary>
+    Dim Obje = Nothing
+    ''' <summary>
+    ''' Follows the same rules as Obje; the two are always set and cleared together.
+    ''' </summary>
+    Dim root = Nothing
+    ''' <summary>
+    ''' Fills the item list for the chosen section and records root and Obje for the other handlers.
+    ''' </summary>
+    Private Sub TreeView1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterSelect
+        '=========================================================
+        '            Let's Update The info
+        '=========================================================
+        Dim ATmp As String = TreeView1.SelectedNode.Name.ToLower
+        ' ListTmp refers to the same control as ListBox1, so both names below act on one list.
+        Dim ListTmp As ListBox = ListBox1 'Set The Listbox var to ListBox1
+        ' Any node whose branch sets no picture keeps this one.
+        PictureBox1.Image = My.Resources.unknow 'set default pic was the root of the pic box
+        '=========================================================
+        '            Let's SHOW DaDa Things
+        '=========================================================
+        'Grow rates
+        ListBox1.Items.Clear()
+        ' Designer node names mix case ("Charge_time", "available_slots", "Node_mana_root") and
+        ' ATmp is lowercased, so every name tested here must be all lower case.
+        If ATmp = "grow_rates" Then
+            ' Obje and root are matched as exact strings in ListBox1_SelectedIndexChanged and
+            ' joined into registry value names, so spell them exactly as they are there,
+            ' underscores included. Obje does not always follow the node name: "mana_requirements"
+            ' sets "Mana Requirments".
+            Obje = "Grow_Rates"
+            root = "Trees"
+            PictureBox1.Image = My.Resources.wood 'Change the Pic
+            ListTmp.Items.Add("Tree 1") : ListTmp.Items.Add("Tree 2") : ListTmp.Items.Add("Tree 3") : ListTmp.Items.Add("Tree 4") : ListTmp.Items.Add("Tree 5") : ListTmp.Items.Add("Tree 6")
+
+            'Wood Ammounts
+        ElseIf ATmp = "wood_ammounts" Then
+            Obje = "Wood_Ammounts"
+            root = "Trees"
+            PictureBox1.Image = My.Resources.wood 'Change the Pic
+            ListTmp.Items.Add("Tree 1") : ListTmp.Items.Add("Tree 2") : ListTmp.Items.Add("Tree 3") : ListTmp.Items.Add("Tree 4") : ListTmp.Items.Add("Tree 5") : ListTmp.Items.Add("Tree 6")
+
+            'Ranges
+        ElseIf ATmp = "ranges" Then
+            Obje = "Ranges"
+            root = "Spells"
+            PictureBox1.Image = My.Resources.spells 'Change the Pic
+            ListTmp.Items.Add("Blast") : ListTmp.Items.Add("Lightning") : ListTmp.Items.Add("Tornado") : ListTmp.Items.Add("Swarm") : ListTmp.Items.Add("Invisibillity") : ListTmp.Items.Add("Firestorm") : ListTmp.Items.Add("Hypnosis") : ListTmp.Items.Add("Ghost Army") : ListTmp.Items.Add("Erosion") : ListTmp.Items.Add("Swamp") : ListTmp.Items.Add("Landbridge") : ListTmp.Items.Add("Angle Of Death") : ListTmp.Items.Add("Earthquake") : ListTmp.Items.Add("Flatten") : ListTmp.Items.Add("Volcano") : ListTmp.Items.Add("Convert") : ListTmp.Items.Add("Magic Sheild") : ListTmp.Items.Add("Teleport") : ListTmp.Items.Add("Bloodlust")
+
+            'Mana Requirments
+        ElseIf ATmp = "mana_requirements" Then
+            Obje = "Mana Requirments"
+            root = "Spells"
+            PictureBox1.Image = My.Resources.spells 'Change the Pic
+            ListTmp.Items.Add("Blast") : ListTmp.Items.Add("Lightning") : ListTmp.Items.Add("Tornado") : ListTmp.Items.Add("Swarm") : ListTmp.Items.Add("Invisibillity") : ListTmp.Items.Add("Firestorm") : ListTmp.Items.Add("Hypnosis") : ListTmp.Items.Add("Ghost Army") : ListTmp.Items.Add("Erosion") : ListTmp.Items.Add("Swamp") : ListTmp.Items.Add("Landbridge") : ListTmp.Items.Add("Angle Of Death") : ListTmp.Items.Add("Earthquake") : ListTmp.Items.Add("Flatten") : ListTmp.Items.Add("Volcano") : ListTmp.Items.Add("Convert") : ListTmp.Items.Add("Magic Sheild")
+
+            'Charge Time
+        ElseIf ATmp = "charge_time" Then
+            Obje = "Charge Time"
+            root = "Spells"
+            PictureBox1.Image = My.Resources.spells 'Change the Pic
+            ListTmp.Items.Add("Blast") : ListTmp.Items.Add("Lightning") : ListTmp.Items.Add("Tornado") : ListTmp.Items.Add("Swarm") : ListTmp.Items.Add("Invisibillity") : ListTmp.Items.Add("Firestorm") : ListTmp.Items.Add("Hypnosis") : ListTmp.Items.Add("Ghost Army") : ListTmp.Items.Add("Erosion") : ListTmp.Items.Add("Swamp") : ListTmp.Items.Add("Landbridge") : ListTmp.Items.Add("Angle Of Death") : ListTmp.Items.Add("Earthquake") : ListTmp.Items.Add("Flatten") : ListTmp.Items.Add("Volcano") : ListTmp.Items.Add("Convert") : ListTmp.Items.Add("Magic Sheild") : ListTmp.Items.Add("Teleport") : ListTmp.Items.Add("Armageddon")
+
+            'Available Slots
+        ElseIf ATmp = "available_slots" Then
+            Obje = "Available Slots"
+            root = "Spells"
+            PictureBox1.Image = My.Resources.spells 'Change the Pic
+            ListTmp.Items.Add("Blast") : ListTmp.Items.Add("Lightning") : ListTmp.Items.Add("Tornado") : ListTmp.Items.Add("Swarm") : ListTmp.Items.Add("Invisibillity") : ListTmp.Items.Add("Firestorm") : ListTmp.Items.Add("Hypnosis") : ListTmp.Items.Add("Ghost Army") : ListTmp.Items.Add("Erosion") : ListTmp.Items.Add("Swamp") : ListTmp.Items.Add("Landbridge") : ListTmp.Items.Add("Angle Of Death") : ListTmp.Items.Add("Earthquake") : ListTmp.Items.Add("Flatten") : ListTmp.Items.Add("Volcano") : ListTmp.Items.Add("Convert") : ListTmp.Items.Add("Magic Sheild") : ListTmp.Items.Add("Teleport") : ListTmp.Items.Add("Armageddon")
+
+            'Walking Speeds
+        ElseIf ATmp = "walking_speeds" Then
+            Obje = "Walking Speeds"
+            root = "Units"
+            PictureBox1.Image = My.Resources.WildEat 'Change the Pic
+            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+
+            'Max Health
+        ElseIf ATmp = "max_health" Then
+            Obje = "Max Health"
+            root = "Units"
+            PictureBox1.Image = My.Resources.WildEat 'Change the Pic
+            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+
+            'Tower Ranges
+        ElseIf ATmp = "tower_ranges" Then
+            Obje = "Tower Ranges"
+            root = "Units"
+            PictureBox1.Image = My.Resources.WildEat 'Change the Pic
+            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+
+            'Mana Value 
+        ElseIf ATmp = "mana_value" Then
+            Obje = "Mana Value"
+            root = "Units"
+            PictureBox1.Image = My.Resources.WildEat 'Change the Pic
+            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+
+            'Attack Power
+        ElseIf ATmp = "attack_power" Then
+            Obje = "Attack Power"
+            root = "Units"
+            PictureBox1.Image = My.Resources.WildEat 'Change the Pic
+            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+
+            'Wood Requirments
+        ElseIf ATmp = "wood_requirment" Then
+            Obje = "Wood Requirment"
+            root = "Buildings"
+            PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
+            ListTmp.Items.Add("Hut 1") : ListTmp.Items.Add("Hut 2") : ListTmp.Items.Add("Hut 3") : ListTmp.Items.Add("Spy Training") : ListTmp.Items.Add("Warrior Training") : ListTmp.Items.Add("Firewarrior Training") : ListTmp.Items.Add("??") : ListTmp.Items.Add("Tower") : ListTmp.Items.Add("Preacher Training") : ListTmp.Items.Add("Boat Hut") : ListTmp.Items.Add("Balloon Hut")
+
+            'Training Mana Cost
+        ElseIf ATmp = "training_mana_cost" Then
+            Obje = "Training Mana Cost"
+            root = "Buildings"
+            PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
+            ListTmp.Items.Add("Warrior Training") : ListTmp.Items.Add("Spy Training") : ListTmp.Items.Add("Preacher Training") : ListTmp.Items.Add("FireWarrior Training")
+
+            'Wood Required
+        ElseIf ATmp = "wood_required" Then
+            Obje = "Wood Required"
+            ' This spelling goes into the registry value names for both transport sections, so
+            ' changing it loses access to values already saved.
+            root = "Transpotation"
+            PictureBox1.Image = My.Resources.wood 'Change the Pic
+            ListTmp.Items.Add("Boat") : ListTmp.Items.Add("Balloon")
+
+            'Life Time
+        ElseIf ATmp = "life_time" Then
+            Obje = "Life Time"
+            root = "Transpotation"
+            PictureBox1.Image = My.Resources.red_cross_icon 'Change the Pic
+            ListTmp.Items.Add("Boat") : ListTmp.Items.Add("Balloon")
+
+            'Spell unit effect
+        ElseIf ATmp = "spell_unit_effect" Then
+            Obje = "Spell Unit Effect"
+            root = "Durations"
+            PictureBox1.Image = My.Resources.spells 'Change the Pic
+            ListTmp.Items.Add("Spy Disguise Delay") : ListTmp.Items.Add("Invisibilliy Units Effected") : ListTmp.Items.Add("Hypnosis Units Effected") : ListTmp.Items.Add("Lightning Units Effected") : ListTmp.Items.Add("Magic Sheild Units Effected")
+
+            'Aod lifetime
+        ElseIf ATmp = "aod_lifetime" Then
+            Obje = "AoD Lifetime"
+            root = "Durations"
+            PictureBox1.Image = My.Resources.spells 'Change the Pic
+            ListTmp.Items.Add("AoD Duration")
+
+            'Firestorm duration
+        ElseIf ATmp = "firestorm_duration" Then
+            Obje = "Firestorm Duration"
+            root = "Durations"
+            PictureBox1.Image = My.Resources.spells 'Change the Pic
+            ListTmp.Items.Add("Firestorm Duration")
+
+            'General Mana
+        ElseIf ATmp = "general" Then
+            Obje = "General"
+            root = "Mana"
+            PictureBox1.Image = My.Resources.spells 'Change the Pic
+            ListTmp.Items.Add("Starting Mana") : ListTmp.Items.Add("Max Mana")
+
+            'Huts
+        ElseIf ATmp = "huts" Then
+            Obje = "Huts"
+            root = "Mana"
+            PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
+            ListTmp.Items.Add("Small Hut") : ListTmp.Items.Add("Medium Hut") : ListTmp.Items.Add("Large Hut")
+
+            'Define roots
+        ElseIf ATmp.Contains("node_tree") Then
+            PictureBox1.Image = My.Resources.wood
+        ElseIf ATmp.Contains("node_spells") Then
+            PictureBox1.Image = My.Resources.spells
+        ElseIf ATmp.Contains("node_units") Then
+            PictureBox1.Image = My.Resources.WildEat
+        ElseIf ATmp.Contains("node_buildings") Then
+            PictureBox1.Image = My.Resources.hutdefault
+        ElseIf ATmp.Contains("node_mana") Then
+            PictureBox1.Image = My.Resources.spells
+        ElseIf ATmp.Contains("node_durations") Then
+            PictureBox1.Image = My.Resources.Clock_icon
+        ElseIf ATmp.Contains("node_transportation") Then
+            PictureBox1.Image = My.Resources.ballon_icon
+
+        Else
+            'Nada Baby!
+        End If
+
+        '=========================================================
+        '            Yeh The ListBox Fix
+        '=========================================================
+        If ListBox1.Items.Count = 0 Then
+            Obje = Nothing
+            root = Nothing
+        End If
+        '=========================================================
+        '            We Need The List To Be Nice
+        '=========================================================
+        ListTmp.Sorted = True 'Sort the darn list it looks nice!
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' The button text is the only record of the expanded state. ToLower lets the designer text
+        ' "Expand" match.
+        If Button1.Text.ToLower = "expand" Then
+            Button1.Text = "Collapse"
+            TreeView1.ExpandAll()
+        Else
+            Button1.Text = "Expand"
+            TreeView1.CollapseAll()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Lazy is enabled in the designer with no Interval set, so it ticks at the Timer default of
+    ''' 100 ms. Each tick brings the labels and the value box's enabled state in line with root and
+    ''' Obje.
+    ''' </summary>
+    Private Sub Lazy_Tick(sender As Object, e As EventArgs) Handles Lazy.Tick
+        '=========================================================
+        '            Changing The Focus
+        '=========================================================
+        If root = Nothing Then
+            ' Once root is Nothing, both fields take the string "Nothing Selected...". That is no
+            ' longer Nothing, so this block runs once per reset rather than on every tick.
+            root = "Nothing Selected..." : Obje = "Nothing Selected..." : Label2.Text = "Object: Nothing Selected..."
+        Else
+
+        End If
+        '=========================================================
+        '            Updating The Labels
+        '=========================================================
+        Label4.Text = "Root: " & root
+        ' Obje.ToString needs Obje to be set here. The check above covers this only because root
+        ' and Obje are always set or cleared together, so keep them paired. The underscore swap is
+        ' for display only; the registry name keeps "Grow_Rates".
+        Label1.Text = "Section: " & Obje.ToString.Replace("_", " ")
+        ' This text must match the string set above exactly, or the box stays enabled while no
+        ' section is chosen.
+        If Obje = "Nothing Selected..." Then
+            MaskedTextBox1.Enabled = False
+        Else
+            MaskedTextBox1.Enabled = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows the picture and default for the chosen item, then loads its saved value from the
+    ''' registry.
+    ''' </summary>
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        '=========================================================
+        '            Pick Either Treath Has Any WaterLily
+        '=========================================================
+        PictureBox1.Image = My.Resources.unknow
+        ' Clearing the list in the tree handler can leave no selected item. Without this check the
+        ' ToString calls below would run on Nothing.
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
+        Dim stmp As String = ListBox1.SelectedItem.ToString.ToLower
+
+
+        'presets
+        If stmp = "blast" Then PictureBox1.Image = My.Resources.blast
+        ' These are separate Ifs, not ElseIf, so a later match replaces an earlier one. An item
+        ' that matches nothing keeps the "unknow" picture set above.
+        If stmp = "angle of death" Then PictureBox1.Image = My.Resources.aod
+        If stmp = "volcano" Then PictureBox1.Image = My.Resources.volcano
+        If stmp = "convert" Then PictureBox1.Image = My.Resources.convert
+        If stmp = "hypnosis" Then PictureBox1.Image = My.Resources.hypnosis
+        If stmp = "erosion" Then PictureBox1.Image = My.Resources.sink
+        If stmp = "earthquake" Then PictureBox1.Image = My.Resources.earthquake
+        If stmp = "flatten" Then PictureBox1.Image = My.Resources.flatten
+        If stmp = "lightning" Then PictureBox1.Image = My.Resources.lightning
+        If stmp = "tornado" Then PictureBox1.Image = My.Resources.tornado
+        If stmp = "firestorm" Then PictureBox1.Image = My.Resources.firestorm
+        If stmp = "swamp" Then PictureBox1.Image = My.Resources.swamp
+        If stmp = "landbridge" Then PictureBox1.Image = My.Resources.landbridge
+        If stmp = "swarm" Then PictureBox1.Image = My.Resources.swarm
+        If stmp = "invisibillity" Then PictureBox1.Image = My.Resources.invisible
+        If stmp = "magic sheild" Then PictureBox1.Image = My.Resources.magic_sheild
+        If stmp = "bloodlust" Then PictureBox1.Image = My.Resources.unknow
+        If stmp = "teleport" Then PictureBox1.Image = My.Resources.unknow
+        If stmp = "ghost army" Then PictureBox1.Image = My.Resources.unknow
+        If stmp = "armageddon" Then PictureBox1.Image = My.Resources.unknow
+
+        ' Matches "tree 1" to "tree 6"; no other item text contains "tree".
+        If stmp.Contains("tree") Then PictureBox1.Image = My.Resources.wood
+
+        If stmp = "brave" Then PictureBox1.Image = My.Resources.BluePickBum
+        If stmp = "warrior" Then PictureBox1.Image = My.Resources.BlueWarriorPunch
+        If stmp = "spy" Then PictureBox1.Image = My.Resources.SpyFlinch1
+        If stmp = "preist" Then PictureBox1.Image = My.Resources.BlueArmUp
+        If stmp = "firewarrior" Then PictureBox1.Image = My.Resources.BlueFireJumpingFront
+        If stmp = "shaman" Then PictureBox1.Image = My.Resources.BlueShaStand
+
+        If stmp = "hut 1" Then PictureBox1.Image = My.Resources.Hut
+        If stmp = "hut 2" Then PictureBox1.Image = My.Resources.Hut
+        If stmp = "small hut" Then PictureBox1.Image = My.Resources.Hut
+        If stmp = "medium hut" Then PictureBox1.Image = My.Resources.Hut
+        If stmp = "large hut" Then PictureBox1.Image = My.Resources.Hut
+        If stmp = "hut 3" Then PictureBox1.Image = My.Resources.Hut
+        If stmp = "tower" Then PictureBox1.Image = My.Resources.tower
+        If stmp = "warrior training" Then PictureBox1.Image = My.Resources.WarirorHut
+        If stmp = "spy training" Then PictureBox1.Image = My.Resources.spy
+        If stmp = "boat hut" Then PictureBox1.Image = My.Resources.Boat
+        If stmp = "balloon hut" Then PictureBox1.Image = My.Resources.Balloon
+        If stmp = "firewarrior training" Then PictureBox1.Image = My.Resources.FW
+        If stmp = "preacher training" Then PictureBox1.Image = My.Resources.preacher
+
+        If stmp = "starting mana" Then PictureBox1.Image = My.Resources.spells
+        If stmp = "max mana" Then PictureBox1.Image = My.Resources.spells
+        If stmp = "aod duration" Then PictureBox1.Image = My.Resources.aod
+        If stmp = "firestorm duration" Then PictureBox1.Image = My.Resources.firestorm
+        If stmp = "spy disguise delay" Then PictureBox1.Image = My.Resources.SpyFlinch1
+        If stmp = "invisibilliy units effected" Then PictureBox1.Image = My.Resources.invisible
+        If stmp = "hypnosis units effected" Then PictureBox1.Image = My.Resources.hypnosis
+        If stmp = "lightning units effected" Then PictureBox1.Image = My.Resources.lightning
+        If stmp = "magic sheild units effected" Then PictureBox1.Image = My.Resources.magic_sheild
+
+        '=========================================================
+        '            Let's Check Out The Day
+        '=========================================================
+        If root = "Trees" Then
+            ' Defaults are known only for the Trees and Spells roots; every other root shows "No
+            ' Val". Within a matched section, an item with no branch leaves Label3 holding the
+            ' previous item's default, so each item added for these sections needs a branch here.
+            If Obje = "Grow_Rates" Then
+                If stmp.Contains("tree") Then
+                    Label3.Text = "Default Value: 2"
+                End If
+            End If
+            If Obje = "Wood_Ammounts" Then
+                If stmp.Contains("tree") Then
+                    Label3.Text = "Default Value: 400"
+                End If
+            End If
+        ElseIf root = "Spells" Then
+            If Obje = "Ranges" Then
+                '=====================================================================================
+                '                   Ranges
+                '=====================================================================================
+                If stmp = "blast" Then
+                    Label3.Text = "Default Value: 3072"
+                ElseIf stmp = "angle of death" Then
+                    Label3.Text = "Default Value: 3072"
+                ElseIf stmp = "volcano" Then
+                    Label3.Text = "Default Value: 3072"
+                ElseIf stmp = "convert" Then
+                    Label3.Text = "Default Value: 8192"
+                ElseIf stmp = "hypnosis" Then
+                    Label3.Text = "Default Value: 4096"
+                ElseIf stmp = "erosion" Then
+                    Label3.Text = "Default Value: 4036"
+                ElseIf stmp = "earthquake" Then
+                    Label3.Text = "Default Value: 4036"
+                ElseIf stmp = "flatten" Then
+                    Label3.Text = "Default Value: 4036"
+                ElseIf stmp = "lightning" Then
+                    Label3.Text = "Default Value: 6144"
+                ElseIf stmp = "tornado" Then
+                    Label3.Text = "Default Value: 4096"
+                ElseIf stmp = "firestorm" Then
+                    Label3.Text = "Default Value: 4096"
+                ElseIf stmp = "swamp" Then
+                    Label3.Text = "Default Value: 6144"
+                ElseIf stmp = "landbridge" Then
+                    Label3.Text = "Default Value: 5120"
+                ElseIf stmp = "swarm" Then
+                    Label3.Text = "Default Value: 6144"
+                ElseIf stmp = "invisibillity" Then
+                    Label3.Text = "Default Value: 4096"
+                ElseIf stmp = "magic sheild" Then
+                    Label3.Text = "Default Value: 4096"
+                ElseIf stmp = "bloodlust" Then
+                    Label3.Text = "Default Value: 4096"
+                ElseIf stmp = "teleport" Then
+                    Label3.Text = "Default Value: 65536"
+                ElseIf stmp = "ghost army" Then
+                    Label3.Text = "Default Value: 4096"
+                End If
+            End If
+
+            If Obje = "Mana Requirments" Then
+                '=====================================================================================
+                '                   Mana Requirments
+                '=====================================================================================
+                If stmp = "blast" Then
+                    Label3.Text = "Default Value: 10000"
+                ElseIf stmp = "angle of death" Then
+                    Label3.Text = "Default Value: 510000"
+                ElseIf stmp = "volcano" Then
+                    Label3.Text = "Default Value: 800000"
+                ElseIf stmp = "convert" Then
+                    Label3.Text = "Default Value: 10000"
+                ElseIf stmp = "hypnosis" Then
+                    Label3.Text = "Default Value: 85000"
+                ElseIf stmp = "erosion" Then
+                    Label3.Text = "Default Value: 210000"
+                ElseIf stmp = "earthquake" Then
+                    Label3.Text = "Default Value: 175000"
+                ElseIf stmp = "flatten" Then
+                    Label3.Text = "Default Value: 125000"
+                ElseIf stmp = "lightning" Then
+                    Label3.Text = "Default Value: 80000"
+                ElseIf stmp = "tornado" Then
+                    Label3.Text = "Default Value: 90000"
+                ElseIf stmp = "firestorm" Then
+                    Label3.Text = "Default Value: 400000"
+                ElseIf stmp = "swamp" Then
+                    Label3.Text = "Default Value: 100000"
+                ElseIf stmp = "landbridge" Then
+                    Label3.Text = "Default Value: 70000"
+                ElseIf stmp = "swarm" Then
+                    Label3.Text = "Default Value: 40000"
+                ElseIf stmp = "invisibillity" Then
+                    Label3.Text = "Default Value: 50000"
+                ElseIf stmp = "magic sheild" Then
+                    Label3.Text = "Default Value: 60000"
+                ElseIf stmp = "teleport" Then
+                    Label3.Text = "Default Value: 65536"
+                ElseIf stmp = "ghost army" Then
+                    Label3.Text = "Default Value: 18000"
+                End If
+            End If
+
+            If Obje = "Charge Time" Then
+
+                '=====================================================================================
+                '                   Charge Time
+                '=====================================================================================
+                If stmp = "blast" Then
+                    Label3.Text = "Default Value: 30"
+                ElseIf stmp = "angle of death" Then
+                    Label3.Text = "Default Value: 300"
+                ElseIf stmp = "volcano" Then
+                    Label3.Text = "Default Value: 300"
+                ElseIf stmp = "convert" Then
+                    Label3.Text = "Default Value: 300"
+                ElseIf stmp = "hypnosis" Then
+                    Label3.Text = "Default Value: 240"
+                ElseIf stmp = "erosion" Then
+                    Label3.Text = "Default Value: 240"
+                ElseIf stmp = "earthquake" Then
+                    Label3.Text = "Default Value: 240"
+                ElseIf stmp = "flatten" Then
+                    Label3.Text = "Default Value: 240"
+                ElseIf stmp = "lightning" Then
+                    Label3.Text = "Default Value: 180"
+                ElseIf stmp = "tornado" Then
+                    Label3.Text = "Default Value: 180"
+                ElseIf stmp = "firestorm" Then
+                    Label3.Text = "Default Value: 180"
+                ElseIf stmp = "swamp" Then
+                    Label3.Text = "Default Value: 180"
+                ElseIf stmp = "landbridge" Then
+                    Label3.Text = "Default Value: 180"
+                ElseIf stmp = "swarm" Then
+                    Label3.Text = "Default Value: 45"
+                ElseIf stmp = "invisibillity" Then
+                    Label3.Text = "Default Value: 120"
+                ElseIf stmp = "magic sheild" Then
+                    Label3.Text = "Default Value: 120"
+                ElseIf stmp = "teleport" Then
+                    Label3.Text = "Default Value: 120"
+                ElseIf stmp = "ghost army" Then
+                    Label3.Text = "Default Value: 60"
+                ElseIf stmp = "teleport" Then
+                    Label3.Text = "Default Value: 120"
+                ElseIf stmp = "armageddon" Then
+                    Label3.Text = "Default Value: 60"
+                End If
+            End If
+            If Obje = "Available Slots" Then
+                '=====================================================================================
+                '                   Max ammount of a spell avalaible
+                '=====================================================================================
+                If stmp = "blast" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "angle of death" Then
+                    Label3.Text = "Default Value: 1"
+                ElseIf stmp = "volcano" Then
+                    Label3.Text = "Default Value: 1"
+                ElseIf stmp = "convert" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "hypnosis" Then
+                    Label3.Text = "Default Value: 3"
+                ElseIf stmp = "erosion" Then
+                    Label3.Text = "Default Value: 2"
+                ElseIf stmp = "earthquake" Then
+                    Label3.Text = "Default Value: 2"
+                ElseIf stmp = "flatten" Then
+                    Label3.Text = "Default Value: 3"
+                ElseIf stmp = "lightning" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "tornado" Then
+                    Label3.Text = "Default Value: 3"
+                ElseIf stmp = "firestorm" Then
+                    Label3.Text = "Default Value: 2"
+                ElseIf stmp = "swamp" Then
+                    Label3.Text = "Default Value: 3"
+                ElseIf stmp = "landbridge" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "swarm" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "invisibillity" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "magic sheild" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "bloodlust" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "ghost army" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "teleport" Then
+                    Label3.Text = "Default Value: 4"
+                ElseIf stmp = "armageddon" Then
+                    Label3.Text = "Default Value: 1"
+                End If
+            End If
+        Else
+            Label3.Text = "Default Value: No Val"
+        End If
+        '=========================================================
+        '            Let's LIST DATA O.o
+        '=========================================================
+        Label2.Text = "Object: " & ListBox1.SelectedItem.ToString
+
+        ' The value name is root, Obje and the item text joined with no separator. For example
+        ' "Spells" & "Ranges" & "Blast" gives "SpellsRangesBlast", so renaming any of the three
+        ' strings stops old saved values from being found. Label2 must already hold the new item
+        ' before this line, because the name is read back out of it.
+        Dim reg As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", root & Obje & Label2.Text.Replace("Object: ", Nothing), "Nothing")
+        ' Setting the text raises TextChanged, which writes the value straight back under the same
+        ' name. When no value is saved yet, the fallback "Nothing" is what gets stored. If the
+        ' Save key itself is absent, GetValue returns Nothing instead of the fallback.
+        MaskedTextBox1.Text = reg
+
+    End Sub
+
+    ''' <summary>
+    ''' Runs on every keystroke and on every change made from code, so selecting an item and
+    ''' clicking Default both save too. No mask is set in the designer, so any text is stored
+    ''' exactly as typed, as a string value.
+    ''' </summary>
+    Private Sub MaskedTextBox1_TextChanged(sender As Object, e As EventArgs) Handles MaskedTextBox1.TextChanged
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", root & Obje & Label2.Text.Replace("Object: ", Nothing), MaskedTextBox1.Text)
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' The default comes only from Label3's text. For example "Default Value: 3072" becomes
+        ' "3072", and TextChanged then saves it. For roots without defaults this writes "No Val".
+        MaskedTextBox1.Text = Label3.Text.Replace("Default Value: ", Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' The form only opens when the registry marker checked below is present.
+    ''' </summary>
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim regt As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", "NoRegistery", 0)
+        ' Only a stored value that compares equal to "1" lets the form open. A missing key or
+        ' value gives Nothing or the fallback 0, and both fail this test. Otherwise the message is
+        ' shown and End stops the whole application before the form appears.
+        If regt = "1" Then
+            'Nada
+        Else
+            MsgBox("Import Registery Database")
+            End
+        End If
+
+    End Sub
+End Class
