@@ -99,6 +99,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub DefaultsFollowTheRootAndAnUnsavedItemStoresNothing()
+        ' A saved value here makes the box's text change when the unsaved item below is chosen.
         Registry.SetValue(Save, "TreesWood_AmmountsTree 2", "5")
         ChooseSection("Wood_Ammounts")
         ChooseItem("Tree 2")
