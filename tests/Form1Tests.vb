@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports Microsoft.Win32
-
 ''' <summary>
 ''' Each job of Form1, acted on as a user does, with the database imported first.
 ''' </summary>

@@ -1,6 +1,3 @@
-Imports System.Diagnostics
-Imports System.IO
-
 ' One test at a time: a key pressed for one program's message box must not reach another's window.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
