@@ -542,19 +542,23 @@ Public Class Form1
         ' strings stops old saved values from being found. Label2 must already hold the new item
         ' before this line, because the name is read back out of it.
         Dim reg As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", root & Obje & Label2.Text.Replace("Object: ", Nothing), "Nothing")
-        ' Setting the text raises TextChanged, which writes the value straight back under the same
-        ' name. When no value is saved yet, the fallback "Nothing" is what gets stored. If the
-        ' Save key itself is absent, GetValue returns Nothing instead of the fallback.
+        ' The handler is off while the loaded value is shown, so the fallback "Nothing" for an
+        ' unsaved item is not stored. If the Save key itself is absent, GetValue returns Nothing
+        ' instead of the fallback.
+        RemoveHandler MaskedTextBox1.TextChanged, AddressOf MaskedTextBox1_TextChanged
         MaskedTextBox1.Text = reg
+        AddHandler MaskedTextBox1.TextChanged, AddressOf MaskedTextBox1_TextChanged
 
     End Sub
 
     ''' <summary>
-    ''' Runs on every keystroke and on every change made from code, so selecting an item and
-    ''' clicking Default both save too. No mask is set in the designer, so any text is stored
-    ''' exactly as typed, as a string value.
+    ''' Runs on every keystroke and on every change made from code, so clicking Default saves
+    ''' too. No mask is set in the designer, so any text is stored exactly as typed, as a string
+    ''' value. Nothing is saved while no item is chosen, as Label2 may still name another
+    ''' section's item.
     ''' </summary>
     Private Sub MaskedTextBox1_TextChanged(sender As Object, e As EventArgs) Handles MaskedTextBox1.TextChanged
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", root & Obje & Label2.Text.Replace("Object: ", Nothing), MaskedTextBox1.Text)
     End Sub
 

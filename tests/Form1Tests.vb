@@ -107,7 +107,7 @@ Public Class Form1Tests
         ChooseItem("Spy")
         Assert.Equal("Default Value: No Val", Text("Label3"))
         Assert.Equal("Nothing", Text("MaskedTextBox1"))
-        Assert.Equal("Nothing", Registry.GetValue(Save, "UnitsMax HealthSpy", Nothing))
+        Assert.Null(Registry.GetValue(Save, "UnitsMax HealthSpy", Nothing))
     End Sub
 
     <Fact>
@@ -119,6 +119,12 @@ Public Class Form1Tests
         ChooseItem("Blast")
         ChooseItem("Swarm")
         Assert.Equal("1234", Text("MaskedTextBox1"))
+
+        ' Another section lists Swarm too, but no item of it is chosen yet: typing saves nothing.
+        Registry.SetValue(Save, "SpellsRangesSwarm", "9")
+        ChooseSection("Ranges")
+        Find(Of MaskedTextBox)("MaskedTextBox1").Text = "55"
+        Assert.Equal("9", Registry.GetValue(Save, "SpellsRangesSwarm", Nothing))
     End Sub
 
     <Fact>
