@@ -21,8 +21,6 @@ Public Class Form1
         '            Let's Update The info
         '=========================================================
         Dim ATmp As String = TreeView1.SelectedNode.Name.ToLower
-        ' ListTmp refers to the same control as ListBox1, so both names below act on one list.
-        Dim ListTmp As ListBox = ListBox1 'Set The Listbox var to ListBox1
         ' Any node whose branch sets no picture keeps this one.
         PictureBox1.Image = My.Resources.unknow 'set default pic was the root of the pic box
         '=========================================================
@@ -40,91 +38,91 @@ Public Class Form1
             Obje = "Grow_Rates"
             root = "Trees"
             PictureBox1.Image = My.Resources.wood 'Change the Pic
-            ListTmp.Items.Add("Tree 1") : ListTmp.Items.Add("Tree 2") : ListTmp.Items.Add("Tree 3") : ListTmp.Items.Add("Tree 4") : ListTmp.Items.Add("Tree 5") : ListTmp.Items.Add("Tree 6")
+            ListBox1.Items.Add("Tree 1") : ListBox1.Items.Add("Tree 2") : ListBox1.Items.Add("Tree 3") : ListBox1.Items.Add("Tree 4") : ListBox1.Items.Add("Tree 5") : ListBox1.Items.Add("Tree 6")
 
             'Wood Ammounts
         ElseIf ATmp = "wood_ammounts" Then
             Obje = "Wood_Ammounts"
             root = "Trees"
             PictureBox1.Image = My.Resources.wood 'Change the Pic
-            ListTmp.Items.Add("Tree 1") : ListTmp.Items.Add("Tree 2") : ListTmp.Items.Add("Tree 3") : ListTmp.Items.Add("Tree 4") : ListTmp.Items.Add("Tree 5") : ListTmp.Items.Add("Tree 6")
+            ListBox1.Items.Add("Tree 1") : ListBox1.Items.Add("Tree 2") : ListBox1.Items.Add("Tree 3") : ListBox1.Items.Add("Tree 4") : ListBox1.Items.Add("Tree 5") : ListBox1.Items.Add("Tree 6")
 
             'Ranges
         ElseIf ATmp = "ranges" Then
             Obje = "Ranges"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
-            ListTmp.Items.Add("Blast") : ListTmp.Items.Add("Lightning") : ListTmp.Items.Add("Tornado") : ListTmp.Items.Add("Swarm") : ListTmp.Items.Add("Invisibillity") : ListTmp.Items.Add("Firestorm") : ListTmp.Items.Add("Hypnosis") : ListTmp.Items.Add("Ghost Army") : ListTmp.Items.Add("Erosion") : ListTmp.Items.Add("Swamp") : ListTmp.Items.Add("Landbridge") : ListTmp.Items.Add("Angle Of Death") : ListTmp.Items.Add("Earthquake") : ListTmp.Items.Add("Flatten") : ListTmp.Items.Add("Volcano") : ListTmp.Items.Add("Convert") : ListTmp.Items.Add("Magic Sheild") : ListTmp.Items.Add("Teleport") : ListTmp.Items.Add("Bloodlust")
+            ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Bloodlust")
 
             'Mana Requirments
         ElseIf ATmp = "mana_requirements" Then
             Obje = "Mana Requirments"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
-            ListTmp.Items.Add("Blast") : ListTmp.Items.Add("Lightning") : ListTmp.Items.Add("Tornado") : ListTmp.Items.Add("Swarm") : ListTmp.Items.Add("Invisibillity") : ListTmp.Items.Add("Firestorm") : ListTmp.Items.Add("Hypnosis") : ListTmp.Items.Add("Ghost Army") : ListTmp.Items.Add("Erosion") : ListTmp.Items.Add("Swamp") : ListTmp.Items.Add("Landbridge") : ListTmp.Items.Add("Angle Of Death") : ListTmp.Items.Add("Earthquake") : ListTmp.Items.Add("Flatten") : ListTmp.Items.Add("Volcano") : ListTmp.Items.Add("Convert") : ListTmp.Items.Add("Magic Sheild")
+            ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild")
 
             'Charge Time
         ElseIf ATmp = "charge_time" Then
             Obje = "Charge Time"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
-            ListTmp.Items.Add("Blast") : ListTmp.Items.Add("Lightning") : ListTmp.Items.Add("Tornado") : ListTmp.Items.Add("Swarm") : ListTmp.Items.Add("Invisibillity") : ListTmp.Items.Add("Firestorm") : ListTmp.Items.Add("Hypnosis") : ListTmp.Items.Add("Ghost Army") : ListTmp.Items.Add("Erosion") : ListTmp.Items.Add("Swamp") : ListTmp.Items.Add("Landbridge") : ListTmp.Items.Add("Angle Of Death") : ListTmp.Items.Add("Earthquake") : ListTmp.Items.Add("Flatten") : ListTmp.Items.Add("Volcano") : ListTmp.Items.Add("Convert") : ListTmp.Items.Add("Magic Sheild") : ListTmp.Items.Add("Teleport") : ListTmp.Items.Add("Armageddon")
+            ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Armageddon")
 
             'Available Slots
         ElseIf ATmp = "available_slots" Then
             Obje = "Available Slots"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
-            ListTmp.Items.Add("Blast") : ListTmp.Items.Add("Lightning") : ListTmp.Items.Add("Tornado") : ListTmp.Items.Add("Swarm") : ListTmp.Items.Add("Invisibillity") : ListTmp.Items.Add("Firestorm") : ListTmp.Items.Add("Hypnosis") : ListTmp.Items.Add("Ghost Army") : ListTmp.Items.Add("Erosion") : ListTmp.Items.Add("Swamp") : ListTmp.Items.Add("Landbridge") : ListTmp.Items.Add("Angle Of Death") : ListTmp.Items.Add("Earthquake") : ListTmp.Items.Add("Flatten") : ListTmp.Items.Add("Volcano") : ListTmp.Items.Add("Convert") : ListTmp.Items.Add("Magic Sheild") : ListTmp.Items.Add("Teleport") : ListTmp.Items.Add("Armageddon")
+            ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Armageddon")
 
             'Walking Speeds
         ElseIf ATmp = "walking_speeds" Then
             Obje = "Walking Speeds"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
-            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+            ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Max Health
         ElseIf ATmp = "max_health" Then
             Obje = "Max Health"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
-            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+            ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Tower Ranges
         ElseIf ATmp = "tower_ranges" Then
             Obje = "Tower Ranges"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
-            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+            ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Mana Value 
         ElseIf ATmp = "mana_value" Then
             Obje = "Mana Value"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
-            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+            ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Attack Power
         ElseIf ATmp = "attack_power" Then
             Obje = "Attack Power"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
-            ListTmp.Items.Add("Brave") : ListTmp.Items.Add("Warrior") : ListTmp.Items.Add("Preist") : ListTmp.Items.Add("Spy") : ListTmp.Items.Add("FireWarrior") : ListTmp.Items.Add("Shaman")
+            ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Wood Requirments
         ElseIf ATmp = "wood_requirment" Then
             Obje = "Wood Requirment"
             root = "Buildings"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
-            ListTmp.Items.Add("Hut 1") : ListTmp.Items.Add("Hut 2") : ListTmp.Items.Add("Hut 3") : ListTmp.Items.Add("Spy Training") : ListTmp.Items.Add("Warrior Training") : ListTmp.Items.Add("Firewarrior Training") : ListTmp.Items.Add("??") : ListTmp.Items.Add("Tower") : ListTmp.Items.Add("Preacher Training") : ListTmp.Items.Add("Boat Hut") : ListTmp.Items.Add("Balloon Hut")
+            ListBox1.Items.Add("Hut 1") : ListBox1.Items.Add("Hut 2") : ListBox1.Items.Add("Hut 3") : ListBox1.Items.Add("Spy Training") : ListBox1.Items.Add("Warrior Training") : ListBox1.Items.Add("Firewarrior Training") : ListBox1.Items.Add("??") : ListBox1.Items.Add("Tower") : ListBox1.Items.Add("Preacher Training") : ListBox1.Items.Add("Boat Hut") : ListBox1.Items.Add("Balloon Hut")
 
             'Training Mana Cost
         ElseIf ATmp = "training_mana_cost" Then
             Obje = "Training Mana Cost"
             root = "Buildings"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
-            ListTmp.Items.Add("Warrior Training") : ListTmp.Items.Add("Spy Training") : ListTmp.Items.Add("Preacher Training") : ListTmp.Items.Add("FireWarrior Training")
+            ListBox1.Items.Add("Warrior Training") : ListBox1.Items.Add("Spy Training") : ListBox1.Items.Add("Preacher Training") : ListBox1.Items.Add("FireWarrior Training")
 
             'Wood Required
         ElseIf ATmp = "wood_required" Then
@@ -133,49 +131,49 @@ Public Class Form1
             ' changing it loses access to values already saved.
             root = "Transpotation"
             PictureBox1.Image = My.Resources.wood 'Change the Pic
-            ListTmp.Items.Add("Boat") : ListTmp.Items.Add("Balloon")
+            ListBox1.Items.Add("Boat") : ListBox1.Items.Add("Balloon")
 
             'Life Time
         ElseIf ATmp = "life_time" Then
             Obje = "Life Time"
             root = "Transpotation"
             PictureBox1.Image = My.Resources.red_cross_icon 'Change the Pic
-            ListTmp.Items.Add("Boat") : ListTmp.Items.Add("Balloon")
+            ListBox1.Items.Add("Boat") : ListBox1.Items.Add("Balloon")
 
             'Spell unit effect
         ElseIf ATmp = "spell_unit_effect" Then
             Obje = "Spell Unit Effect"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
-            ListTmp.Items.Add("Spy Disguise Delay") : ListTmp.Items.Add("Invisibilliy Units Effected") : ListTmp.Items.Add("Hypnosis Units Effected") : ListTmp.Items.Add("Lightning Units Effected") : ListTmp.Items.Add("Magic Sheild Units Effected")
+            ListBox1.Items.Add("Spy Disguise Delay") : ListBox1.Items.Add("Invisibilliy Units Effected") : ListBox1.Items.Add("Hypnosis Units Effected") : ListBox1.Items.Add("Lightning Units Effected") : ListBox1.Items.Add("Magic Sheild Units Effected")
 
             'Aod lifetime
         ElseIf ATmp = "aod_lifetime" Then
             Obje = "AoD Lifetime"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
-            ListTmp.Items.Add("AoD Duration")
+            ListBox1.Items.Add("AoD Duration")
 
             'Firestorm duration
         ElseIf ATmp = "firestorm_duration" Then
             Obje = "Firestorm Duration"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
-            ListTmp.Items.Add("Firestorm Duration")
+            ListBox1.Items.Add("Firestorm Duration")
 
             'General Mana
         ElseIf ATmp = "general" Then
             Obje = "General"
             root = "Mana"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
-            ListTmp.Items.Add("Starting Mana") : ListTmp.Items.Add("Max Mana")
+            ListBox1.Items.Add("Starting Mana") : ListBox1.Items.Add("Max Mana")
 
             'Huts
         ElseIf ATmp = "huts" Then
             Obje = "Huts"
             root = "Mana"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
-            ListTmp.Items.Add("Small Hut") : ListTmp.Items.Add("Medium Hut") : ListTmp.Items.Add("Large Hut")
+            ListBox1.Items.Add("Small Hut") : ListBox1.Items.Add("Medium Hut") : ListBox1.Items.Add("Large Hut")
 
             'Define roots
         ElseIf ATmp.Contains("node_tree") Then
@@ -207,7 +205,7 @@ Public Class Form1
         '=========================================================
         '            We Need The List To Be Nice
         '=========================================================
-        ListTmp.Sorted = True 'Sort the darn list it looks nice!
+        ListBox1.Sorted = True 'Sort the darn list it looks nice!
 
     End Sub
 
