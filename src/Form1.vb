@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Tree of sections on the left, items in the middle, details and the value box on the right. root
-''' and Obje carry the current selection between the handlers.
+''' and section carry the current selection between the handlers.
 ''' </summary>
 Public Class Form1
     ''' <summary>
@@ -8,13 +8,13 @@ Public Class Form1
     ''' or "Nothing Selected..." once the Lazy timer has run. Declared without a type, so it is an
     ''' Object and its comparisons are late-bound.
     ''' </summary>
-    Dim Obje = Nothing
+    Dim section = Nothing
     ''' <summary>
-    ''' Follows the same rules as Obje; the two are always set and cleared together.
+    ''' Follows the same rules as section; the two are always set and cleared together.
     ''' </summary>
     Dim root = Nothing
     ''' <summary>
-    ''' Fills the item list for the chosen section and records root and Obje for the other handlers.
+    ''' Fills the item list for the chosen section and records root and section for the other handlers.
     ''' </summary>
     Private Sub TreeView1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterSelect
         '=========================================================
@@ -31,102 +31,102 @@ Public Class Form1
         ' Designer node names mix case ("Charge_time", "available_slots", "Node_mana_root") and
         ' ATmp is lowercased, so every name tested here must be all lower case.
         If ATmp = "grow_rates" Then
-            ' Obje and root are matched as exact strings in ListBox1_SelectedIndexChanged and
+            ' section and root are matched as exact strings in ListBox1_SelectedIndexChanged and
             ' joined into registry value names, so spell them exactly as they are there,
-            ' underscores included. Obje does not always follow the node name: "mana_requirements"
+            ' underscores included. section does not always follow the node name: "mana_requirements"
             ' sets "Mana Requirments".
-            Obje = "Grow_Rates"
+            section = "Grow_Rates"
             root = "Trees"
             PictureBox1.Image = My.Resources.wood 'Change the Pic
             ListBox1.Items.Add("Tree 1") : ListBox1.Items.Add("Tree 2") : ListBox1.Items.Add("Tree 3") : ListBox1.Items.Add("Tree 4") : ListBox1.Items.Add("Tree 5") : ListBox1.Items.Add("Tree 6")
 
             'Wood Ammounts
         ElseIf ATmp = "wood_ammounts" Then
-            Obje = "Wood_Ammounts"
+            section = "Wood_Ammounts"
             root = "Trees"
             PictureBox1.Image = My.Resources.wood 'Change the Pic
             ListBox1.Items.Add("Tree 1") : ListBox1.Items.Add("Tree 2") : ListBox1.Items.Add("Tree 3") : ListBox1.Items.Add("Tree 4") : ListBox1.Items.Add("Tree 5") : ListBox1.Items.Add("Tree 6")
 
             'Ranges
         ElseIf ATmp = "ranges" Then
-            Obje = "Ranges"
+            section = "Ranges"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Bloodlust")
 
             'Mana Requirments
         ElseIf ATmp = "mana_requirements" Then
-            Obje = "Mana Requirments"
+            section = "Mana Requirments"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild")
 
             'Charge Time
         ElseIf ATmp = "charge_time" Then
-            Obje = "Charge Time"
+            section = "Charge Time"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Armageddon")
 
             'Available Slots
         ElseIf ATmp = "available_slots" Then
-            Obje = "Available Slots"
+            section = "Available Slots"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Armageddon")
 
             'Walking Speeds
         ElseIf ATmp = "walking_speeds" Then
-            Obje = "Walking Speeds"
+            section = "Walking Speeds"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Max Health
         ElseIf ATmp = "max_health" Then
-            Obje = "Max Health"
+            section = "Max Health"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Tower Ranges
         ElseIf ATmp = "tower_ranges" Then
-            Obje = "Tower Ranges"
+            section = "Tower Ranges"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Mana Value 
         ElseIf ATmp = "mana_value" Then
-            Obje = "Mana Value"
+            section = "Mana Value"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Attack Power
         ElseIf ATmp = "attack_power" Then
-            Obje = "Attack Power"
+            section = "Attack Power"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Wood Requirments
         ElseIf ATmp = "wood_requirment" Then
-            Obje = "Wood Requirment"
+            section = "Wood Requirment"
             root = "Buildings"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
             ListBox1.Items.Add("Hut 1") : ListBox1.Items.Add("Hut 2") : ListBox1.Items.Add("Hut 3") : ListBox1.Items.Add("Spy Training") : ListBox1.Items.Add("Warrior Training") : ListBox1.Items.Add("Firewarrior Training") : ListBox1.Items.Add("??") : ListBox1.Items.Add("Tower") : ListBox1.Items.Add("Preacher Training") : ListBox1.Items.Add("Boat Hut") : ListBox1.Items.Add("Balloon Hut")
 
             'Training Mana Cost
         ElseIf ATmp = "training_mana_cost" Then
-            Obje = "Training Mana Cost"
+            section = "Training Mana Cost"
             root = "Buildings"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
             ListBox1.Items.Add("Warrior Training") : ListBox1.Items.Add("Spy Training") : ListBox1.Items.Add("Preacher Training") : ListBox1.Items.Add("FireWarrior Training")
 
             'Wood Required
         ElseIf ATmp = "wood_required" Then
-            Obje = "Wood Required"
+            section = "Wood Required"
             ' This spelling goes into the registry value names for both transport sections, so
             ' changing it loses access to values already saved.
             root = "Transpotation"
@@ -135,42 +135,42 @@ Public Class Form1
 
             'Life Time
         ElseIf ATmp = "life_time" Then
-            Obje = "Life Time"
+            section = "Life Time"
             root = "Transpotation"
             PictureBox1.Image = My.Resources.red_cross_icon 'Change the Pic
             ListBox1.Items.Add("Boat") : ListBox1.Items.Add("Balloon")
 
             'Spell unit effect
         ElseIf ATmp = "spell_unit_effect" Then
-            Obje = "Spell Unit Effect"
+            section = "Spell Unit Effect"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Spy Disguise Delay") : ListBox1.Items.Add("Invisibilliy Units Effected") : ListBox1.Items.Add("Hypnosis Units Effected") : ListBox1.Items.Add("Lightning Units Effected") : ListBox1.Items.Add("Magic Sheild Units Effected")
 
             'Aod lifetime
         ElseIf ATmp = "aod_lifetime" Then
-            Obje = "AoD Lifetime"
+            section = "AoD Lifetime"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("AoD Duration")
 
             'Firestorm duration
         ElseIf ATmp = "firestorm_duration" Then
-            Obje = "Firestorm Duration"
+            section = "Firestorm Duration"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Firestorm Duration")
 
             'General Mana
         ElseIf ATmp = "general" Then
-            Obje = "General"
+            section = "General"
             root = "Mana"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Starting Mana") : ListBox1.Items.Add("Max Mana")
 
             'Huts
         ElseIf ATmp = "huts" Then
-            Obje = "Huts"
+            section = "Huts"
             root = "Mana"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
             ListBox1.Items.Add("Small Hut") : ListBox1.Items.Add("Medium Hut") : ListBox1.Items.Add("Large Hut")
@@ -199,7 +199,7 @@ Public Class Form1
         '            Yeh The ListBox Fix
         '=========================================================
         If ListBox1.Items.Count = 0 Then
-            Obje = Nothing
+            section = Nothing
             root = Nothing
         End If
         '=========================================================
@@ -224,7 +224,7 @@ Public Class Form1
     ''' <summary>
     ''' Lazy is enabled in the designer with no Interval set, so it ticks at the Timer default of
     ''' 100 ms. Each tick brings the labels and the value box's enabled state in line with root and
-    ''' Obje.
+    ''' section.
     ''' </summary>
     Private Sub Lazy_Tick(sender As Object, e As EventArgs) Handles Lazy.Tick
         '=========================================================
@@ -233,7 +233,7 @@ Public Class Form1
         If root = Nothing Then
             ' Once root is Nothing, both fields take the string "Nothing Selected...". That is no
             ' longer Nothing, so this block runs once per reset rather than on every tick.
-            root = "Nothing Selected..." : Obje = "Nothing Selected..." : Label2.Text = "Object: Nothing Selected..."
+            root = "Nothing Selected..." : section = "Nothing Selected..." : Label2.Text = "Object: Nothing Selected..."
         Else
 
         End If
@@ -241,13 +241,13 @@ Public Class Form1
         '            Updating The Labels
         '=========================================================
         Label4.Text = "Root: " & root
-        ' Obje.ToString needs Obje to be set here. The check above covers this only because root
-        ' and Obje are always set or cleared together, so keep them paired. The underscore swap is
+        ' section.ToString needs section to be set here. The check above covers this only because root
+        ' and section are always set or cleared together, so keep them paired. The underscore swap is
         ' for display only; the registry name keeps "Grow_Rates".
-        Label1.Text = "Section: " & Obje.ToString.Replace("_", " ")
+        Label1.Text = "Section: " & section.ToString.Replace("_", " ")
         ' This text must match the string set above exactly, or the box stays enabled while no
         ' section is chosen.
-        If Obje = "Nothing Selected..." Then
+        If section = "Nothing Selected..." Then
             MaskedTextBox1.Enabled = False
         Else
             MaskedTextBox1.Enabled = True
@@ -335,18 +335,18 @@ Public Class Form1
             ' Defaults are known only for the Trees and Spells roots; every other root shows "No
             ' Val". Within a matched section, an item with no branch leaves Label3 holding the
             ' previous item's default, so each item added for these sections needs a branch here.
-            If Obje = "Grow_Rates" Then
+            If section = "Grow_Rates" Then
                 If stmp.Contains("tree") Then
                     Label3.Text = "Default Value: 2"
                 End If
             End If
-            If Obje = "Wood_Ammounts" Then
+            If section = "Wood_Ammounts" Then
                 If stmp.Contains("tree") Then
                     Label3.Text = "Default Value: 400"
                 End If
             End If
         ElseIf root = "Spells" Then
-            If Obje = "Ranges" Then
+            If section = "Ranges" Then
                 '=====================================================================================
                 '                   Ranges
                 '=====================================================================================
@@ -391,7 +391,7 @@ Public Class Form1
                 End If
             End If
 
-            If Obje = "Mana Requirments" Then
+            If section = "Mana Requirments" Then
                 '=====================================================================================
                 '                   Mana Requirments
                 '=====================================================================================
@@ -434,7 +434,7 @@ Public Class Form1
                 End If
             End If
 
-            If Obje = "Charge Time" Then
+            If section = "Charge Time" Then
 
                 '=====================================================================================
                 '                   Charge Time
@@ -481,7 +481,7 @@ Public Class Form1
                     Label3.Text = "Default Value: 60"
                 End If
             End If
-            If Obje = "Available Slots" Then
+            If section = "Available Slots" Then
                 '=====================================================================================
                 '                   Max ammount of a spell avalaible
                 '=====================================================================================
@@ -535,11 +535,11 @@ Public Class Form1
         '=========================================================
         Label2.Text = "Object: " & ListBox1.SelectedItem.ToString
 
-        ' The value name is root, Obje and the item text joined with no separator. For example
+        ' The value name is root, section and the item text joined with no separator. For example
         ' "Spells" & "Ranges" & "Blast" gives "SpellsRangesBlast", so renaming any of the three
         ' strings stops old saved values from being found. Label2 must already hold the new item
         ' before this line, because the name is read back out of it.
-        Dim reg As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", root & Obje & Label2.Text.Replace("Object: ", Nothing), "Nothing")
+        Dim reg As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", root & section & Label2.Text.Replace("Object: ", Nothing), "Nothing")
         ' The handler is off while the loaded value is shown, so the fallback "Nothing" for an
         ' unsaved item is not stored. If the Save key itself is absent, GetValue returns Nothing
         ' instead of the fallback.
@@ -557,7 +557,7 @@ Public Class Form1
     ''' </summary>
     Private Sub MaskedTextBox1_TextChanged(sender As Object, e As EventArgs) Handles MaskedTextBox1.TextChanged
         If ListBox1.SelectedItem Is Nothing Then Exit Sub
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", root & Obje & Label2.Text.Replace("Object: ", Nothing), MaskedTextBox1.Text)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RalriLia\Pop Game Vals\Save", root & section & Label2.Text.Replace("Object: ", Nothing), MaskedTextBox1.Text)
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
