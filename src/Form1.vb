@@ -20,7 +20,7 @@ Public Class Form1
         '=========================================================
         '            Let's Update The info
         '=========================================================
-        Dim ATmp As String = TreeView1.SelectedNode.Name.ToLower
+        Dim nodeName As String = TreeView1.SelectedNode.Name.ToLower
         ' Any node whose branch sets no picture keeps this one.
         PictureBox1.Image = My.Resources.unknow 'set default pic was the root of the pic box
         '=========================================================
@@ -29,8 +29,8 @@ Public Class Form1
         'Grow rates
         ListBox1.Items.Clear()
         ' Designer node names mix case ("Charge_time", "available_slots", "Node_mana_root") and
-        ' ATmp is lowercased, so every name tested here must be all lower case.
-        If ATmp = "grow_rates" Then
+        ' nodeName is lowercased, so every name tested here must be all lower case.
+        If nodeName = "grow_rates" Then
             ' section and root are matched as exact strings in ListBox1_SelectedIndexChanged and
             ' joined into registry value names, so spell them exactly as they are there,
             ' underscores included. section does not always follow the node name: "mana_requirements"
@@ -41,91 +41,91 @@ Public Class Form1
             ListBox1.Items.Add("Tree 1") : ListBox1.Items.Add("Tree 2") : ListBox1.Items.Add("Tree 3") : ListBox1.Items.Add("Tree 4") : ListBox1.Items.Add("Tree 5") : ListBox1.Items.Add("Tree 6")
 
             'Wood Ammounts
-        ElseIf ATmp = "wood_ammounts" Then
+        ElseIf nodeName = "wood_ammounts" Then
             section = "Wood_Ammounts"
             root = "Trees"
             PictureBox1.Image = My.Resources.wood 'Change the Pic
             ListBox1.Items.Add("Tree 1") : ListBox1.Items.Add("Tree 2") : ListBox1.Items.Add("Tree 3") : ListBox1.Items.Add("Tree 4") : ListBox1.Items.Add("Tree 5") : ListBox1.Items.Add("Tree 6")
 
             'Ranges
-        ElseIf ATmp = "ranges" Then
+        ElseIf nodeName = "ranges" Then
             section = "Ranges"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Bloodlust")
 
             'Mana Requirments
-        ElseIf ATmp = "mana_requirements" Then
+        ElseIf nodeName = "mana_requirements" Then
             section = "Mana Requirments"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild")
 
             'Charge Time
-        ElseIf ATmp = "charge_time" Then
+        ElseIf nodeName = "charge_time" Then
             section = "Charge Time"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Armageddon")
 
             'Available Slots
-        ElseIf ATmp = "available_slots" Then
+        ElseIf nodeName = "available_slots" Then
             section = "Available Slots"
             root = "Spells"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Blast") : ListBox1.Items.Add("Lightning") : ListBox1.Items.Add("Tornado") : ListBox1.Items.Add("Swarm") : ListBox1.Items.Add("Invisibillity") : ListBox1.Items.Add("Firestorm") : ListBox1.Items.Add("Hypnosis") : ListBox1.Items.Add("Ghost Army") : ListBox1.Items.Add("Erosion") : ListBox1.Items.Add("Swamp") : ListBox1.Items.Add("Landbridge") : ListBox1.Items.Add("Angle Of Death") : ListBox1.Items.Add("Earthquake") : ListBox1.Items.Add("Flatten") : ListBox1.Items.Add("Volcano") : ListBox1.Items.Add("Convert") : ListBox1.Items.Add("Magic Sheild") : ListBox1.Items.Add("Teleport") : ListBox1.Items.Add("Armageddon")
 
             'Walking Speeds
-        ElseIf ATmp = "walking_speeds" Then
+        ElseIf nodeName = "walking_speeds" Then
             section = "Walking Speeds"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Max Health
-        ElseIf ATmp = "max_health" Then
+        ElseIf nodeName = "max_health" Then
             section = "Max Health"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Tower Ranges
-        ElseIf ATmp = "tower_ranges" Then
+        ElseIf nodeName = "tower_ranges" Then
             section = "Tower Ranges"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Mana Value 
-        ElseIf ATmp = "mana_value" Then
+        ElseIf nodeName = "mana_value" Then
             section = "Mana Value"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Attack Power
-        ElseIf ATmp = "attack_power" Then
+        ElseIf nodeName = "attack_power" Then
             section = "Attack Power"
             root = "Units"
             PictureBox1.Image = My.Resources.WildEat 'Change the Pic
             ListBox1.Items.Add("Brave") : ListBox1.Items.Add("Warrior") : ListBox1.Items.Add("Preist") : ListBox1.Items.Add("Spy") : ListBox1.Items.Add("FireWarrior") : ListBox1.Items.Add("Shaman")
 
             'Wood Requirments
-        ElseIf ATmp = "wood_requirment" Then
+        ElseIf nodeName = "wood_requirment" Then
             section = "Wood Requirment"
             root = "Buildings"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
             ListBox1.Items.Add("Hut 1") : ListBox1.Items.Add("Hut 2") : ListBox1.Items.Add("Hut 3") : ListBox1.Items.Add("Spy Training") : ListBox1.Items.Add("Warrior Training") : ListBox1.Items.Add("Firewarrior Training") : ListBox1.Items.Add("??") : ListBox1.Items.Add("Tower") : ListBox1.Items.Add("Preacher Training") : ListBox1.Items.Add("Boat Hut") : ListBox1.Items.Add("Balloon Hut")
 
             'Training Mana Cost
-        ElseIf ATmp = "training_mana_cost" Then
+        ElseIf nodeName = "training_mana_cost" Then
             section = "Training Mana Cost"
             root = "Buildings"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
             ListBox1.Items.Add("Warrior Training") : ListBox1.Items.Add("Spy Training") : ListBox1.Items.Add("Preacher Training") : ListBox1.Items.Add("FireWarrior Training")
 
             'Wood Required
-        ElseIf ATmp = "wood_required" Then
+        ElseIf nodeName = "wood_required" Then
             section = "Wood Required"
             ' This spelling goes into the registry value names for both transport sections, so
             ' changing it loses access to values already saved.
@@ -134,61 +134,61 @@ Public Class Form1
             ListBox1.Items.Add("Boat") : ListBox1.Items.Add("Balloon")
 
             'Life Time
-        ElseIf ATmp = "life_time" Then
+        ElseIf nodeName = "life_time" Then
             section = "Life Time"
             root = "Transpotation"
             PictureBox1.Image = My.Resources.red_cross_icon 'Change the Pic
             ListBox1.Items.Add("Boat") : ListBox1.Items.Add("Balloon")
 
             'Spell unit effect
-        ElseIf ATmp = "spell_unit_effect" Then
+        ElseIf nodeName = "spell_unit_effect" Then
             section = "Spell Unit Effect"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Spy Disguise Delay") : ListBox1.Items.Add("Invisibilliy Units Effected") : ListBox1.Items.Add("Hypnosis Units Effected") : ListBox1.Items.Add("Lightning Units Effected") : ListBox1.Items.Add("Magic Sheild Units Effected")
 
             'Aod lifetime
-        ElseIf ATmp = "aod_lifetime" Then
+        ElseIf nodeName = "aod_lifetime" Then
             section = "AoD Lifetime"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("AoD Duration")
 
             'Firestorm duration
-        ElseIf ATmp = "firestorm_duration" Then
+        ElseIf nodeName = "firestorm_duration" Then
             section = "Firestorm Duration"
             root = "Durations"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Firestorm Duration")
 
             'General Mana
-        ElseIf ATmp = "general" Then
+        ElseIf nodeName = "general" Then
             section = "General"
             root = "Mana"
             PictureBox1.Image = My.Resources.spells 'Change the Pic
             ListBox1.Items.Add("Starting Mana") : ListBox1.Items.Add("Max Mana")
 
             'Huts
-        ElseIf ATmp = "huts" Then
+        ElseIf nodeName = "huts" Then
             section = "Huts"
             root = "Mana"
             PictureBox1.Image = My.Resources.hutdefault 'Change the Pic
             ListBox1.Items.Add("Small Hut") : ListBox1.Items.Add("Medium Hut") : ListBox1.Items.Add("Large Hut")
 
             'Define roots
-        ElseIf ATmp.Contains("node_tree") Then
+        ElseIf nodeName.Contains("node_tree") Then
             PictureBox1.Image = My.Resources.wood
-        ElseIf ATmp.Contains("node_spells") Then
+        ElseIf nodeName.Contains("node_spells") Then
             PictureBox1.Image = My.Resources.spells
-        ElseIf ATmp.Contains("node_units") Then
+        ElseIf nodeName.Contains("node_units") Then
             PictureBox1.Image = My.Resources.WildEat
-        ElseIf ATmp.Contains("node_buildings") Then
+        ElseIf nodeName.Contains("node_buildings") Then
             PictureBox1.Image = My.Resources.hutdefault
-        ElseIf ATmp.Contains("node_mana") Then
+        ElseIf nodeName.Contains("node_mana") Then
             PictureBox1.Image = My.Resources.spells
-        ElseIf ATmp.Contains("node_durations") Then
+        ElseIf nodeName.Contains("node_durations") Then
             PictureBox1.Image = My.Resources.Clock_icon
-        ElseIf ATmp.Contains("node_transportation") Then
+        ElseIf nodeName.Contains("node_transportation") Then
             PictureBox1.Image = My.Resources.ballon_icon
 
         Else
@@ -267,66 +267,66 @@ Public Class Form1
         ' Clearing the list in the tree handler can leave no selected item. Without this check the
         ' ToString calls below would run on Nothing.
         If ListBox1.SelectedItem Is Nothing Then Exit Sub
-        Dim stmp As String = ListBox1.SelectedItem.ToString.ToLower
+        Dim itemName As String = ListBox1.SelectedItem.ToString.ToLower
 
 
         'presets
-        If stmp = "blast" Then PictureBox1.Image = My.Resources.blast
+        If itemName = "blast" Then PictureBox1.Image = My.Resources.blast
         ' These are separate Ifs, not ElseIf, so a later match replaces an earlier one. An item
         ' that matches nothing keeps the "unknow" picture set above.
-        If stmp = "angle of death" Then PictureBox1.Image = My.Resources.aod
-        If stmp = "volcano" Then PictureBox1.Image = My.Resources.volcano
-        If stmp = "convert" Then PictureBox1.Image = My.Resources.convert
-        If stmp = "hypnosis" Then PictureBox1.Image = My.Resources.hypnosis
-        If stmp = "erosion" Then PictureBox1.Image = My.Resources.sink
-        If stmp = "earthquake" Then PictureBox1.Image = My.Resources.earthquake
-        If stmp = "flatten" Then PictureBox1.Image = My.Resources.flatten
-        If stmp = "lightning" Then PictureBox1.Image = My.Resources.lightning
-        If stmp = "tornado" Then PictureBox1.Image = My.Resources.tornado
-        If stmp = "firestorm" Then PictureBox1.Image = My.Resources.firestorm
-        If stmp = "swamp" Then PictureBox1.Image = My.Resources.swamp
-        If stmp = "landbridge" Then PictureBox1.Image = My.Resources.landbridge
-        If stmp = "swarm" Then PictureBox1.Image = My.Resources.swarm
-        If stmp = "invisibillity" Then PictureBox1.Image = My.Resources.invisible
-        If stmp = "magic sheild" Then PictureBox1.Image = My.Resources.magic_sheild
-        If stmp = "bloodlust" Then PictureBox1.Image = My.Resources.unknow
-        If stmp = "teleport" Then PictureBox1.Image = My.Resources.unknow
-        If stmp = "ghost army" Then PictureBox1.Image = My.Resources.unknow
-        If stmp = "armageddon" Then PictureBox1.Image = My.Resources.unknow
+        If itemName = "angle of death" Then PictureBox1.Image = My.Resources.aod
+        If itemName = "volcano" Then PictureBox1.Image = My.Resources.volcano
+        If itemName = "convert" Then PictureBox1.Image = My.Resources.convert
+        If itemName = "hypnosis" Then PictureBox1.Image = My.Resources.hypnosis
+        If itemName = "erosion" Then PictureBox1.Image = My.Resources.sink
+        If itemName = "earthquake" Then PictureBox1.Image = My.Resources.earthquake
+        If itemName = "flatten" Then PictureBox1.Image = My.Resources.flatten
+        If itemName = "lightning" Then PictureBox1.Image = My.Resources.lightning
+        If itemName = "tornado" Then PictureBox1.Image = My.Resources.tornado
+        If itemName = "firestorm" Then PictureBox1.Image = My.Resources.firestorm
+        If itemName = "swamp" Then PictureBox1.Image = My.Resources.swamp
+        If itemName = "landbridge" Then PictureBox1.Image = My.Resources.landbridge
+        If itemName = "swarm" Then PictureBox1.Image = My.Resources.swarm
+        If itemName = "invisibillity" Then PictureBox1.Image = My.Resources.invisible
+        If itemName = "magic sheild" Then PictureBox1.Image = My.Resources.magic_sheild
+        If itemName = "bloodlust" Then PictureBox1.Image = My.Resources.unknow
+        If itemName = "teleport" Then PictureBox1.Image = My.Resources.unknow
+        If itemName = "ghost army" Then PictureBox1.Image = My.Resources.unknow
+        If itemName = "armageddon" Then PictureBox1.Image = My.Resources.unknow
 
         ' Matches "tree 1" to "tree 6"; no other item text contains "tree".
-        If stmp.Contains("tree") Then PictureBox1.Image = My.Resources.wood
+        If itemName.Contains("tree") Then PictureBox1.Image = My.Resources.wood
 
-        If stmp = "brave" Then PictureBox1.Image = My.Resources.BluePickBum
-        If stmp = "warrior" Then PictureBox1.Image = My.Resources.BlueWarriorPunch
-        If stmp = "spy" Then PictureBox1.Image = My.Resources.SpyFlinch1
-        If stmp = "preist" Then PictureBox1.Image = My.Resources.BlueArmUp
-        If stmp = "firewarrior" Then PictureBox1.Image = My.Resources.BlueFireJumpingFront
-        If stmp = "shaman" Then PictureBox1.Image = My.Resources.BlueShaStand
+        If itemName = "brave" Then PictureBox1.Image = My.Resources.BluePickBum
+        If itemName = "warrior" Then PictureBox1.Image = My.Resources.BlueWarriorPunch
+        If itemName = "spy" Then PictureBox1.Image = My.Resources.SpyFlinch1
+        If itemName = "preist" Then PictureBox1.Image = My.Resources.BlueArmUp
+        If itemName = "firewarrior" Then PictureBox1.Image = My.Resources.BlueFireJumpingFront
+        If itemName = "shaman" Then PictureBox1.Image = My.Resources.BlueShaStand
 
-        If stmp = "hut 1" Then PictureBox1.Image = My.Resources.Hut
-        If stmp = "hut 2" Then PictureBox1.Image = My.Resources.Hut
-        If stmp = "small hut" Then PictureBox1.Image = My.Resources.Hut
-        If stmp = "medium hut" Then PictureBox1.Image = My.Resources.Hut
-        If stmp = "large hut" Then PictureBox1.Image = My.Resources.Hut
-        If stmp = "hut 3" Then PictureBox1.Image = My.Resources.Hut
-        If stmp = "tower" Then PictureBox1.Image = My.Resources.tower
-        If stmp = "warrior training" Then PictureBox1.Image = My.Resources.WarirorHut
-        If stmp = "spy training" Then PictureBox1.Image = My.Resources.spy
-        If stmp = "boat hut" Then PictureBox1.Image = My.Resources.Boat
-        If stmp = "balloon hut" Then PictureBox1.Image = My.Resources.Balloon
-        If stmp = "firewarrior training" Then PictureBox1.Image = My.Resources.FW
-        If stmp = "preacher training" Then PictureBox1.Image = My.Resources.preacher
+        If itemName = "hut 1" Then PictureBox1.Image = My.Resources.Hut
+        If itemName = "hut 2" Then PictureBox1.Image = My.Resources.Hut
+        If itemName = "small hut" Then PictureBox1.Image = My.Resources.Hut
+        If itemName = "medium hut" Then PictureBox1.Image = My.Resources.Hut
+        If itemName = "large hut" Then PictureBox1.Image = My.Resources.Hut
+        If itemName = "hut 3" Then PictureBox1.Image = My.Resources.Hut
+        If itemName = "tower" Then PictureBox1.Image = My.Resources.tower
+        If itemName = "warrior training" Then PictureBox1.Image = My.Resources.WarirorHut
+        If itemName = "spy training" Then PictureBox1.Image = My.Resources.spy
+        If itemName = "boat hut" Then PictureBox1.Image = My.Resources.Boat
+        If itemName = "balloon hut" Then PictureBox1.Image = My.Resources.Balloon
+        If itemName = "firewarrior training" Then PictureBox1.Image = My.Resources.FW
+        If itemName = "preacher training" Then PictureBox1.Image = My.Resources.preacher
 
-        If stmp = "starting mana" Then PictureBox1.Image = My.Resources.spells
-        If stmp = "max mana" Then PictureBox1.Image = My.Resources.spells
-        If stmp = "aod duration" Then PictureBox1.Image = My.Resources.aod
-        If stmp = "firestorm duration" Then PictureBox1.Image = My.Resources.firestorm
-        If stmp = "spy disguise delay" Then PictureBox1.Image = My.Resources.SpyFlinch1
-        If stmp = "invisibilliy units effected" Then PictureBox1.Image = My.Resources.invisible
-        If stmp = "hypnosis units effected" Then PictureBox1.Image = My.Resources.hypnosis
-        If stmp = "lightning units effected" Then PictureBox1.Image = My.Resources.lightning
-        If stmp = "magic sheild units effected" Then PictureBox1.Image = My.Resources.magic_sheild
+        If itemName = "starting mana" Then PictureBox1.Image = My.Resources.spells
+        If itemName = "max mana" Then PictureBox1.Image = My.Resources.spells
+        If itemName = "aod duration" Then PictureBox1.Image = My.Resources.aod
+        If itemName = "firestorm duration" Then PictureBox1.Image = My.Resources.firestorm
+        If itemName = "spy disguise delay" Then PictureBox1.Image = My.Resources.SpyFlinch1
+        If itemName = "invisibilliy units effected" Then PictureBox1.Image = My.Resources.invisible
+        If itemName = "hypnosis units effected" Then PictureBox1.Image = My.Resources.hypnosis
+        If itemName = "lightning units effected" Then PictureBox1.Image = My.Resources.lightning
+        If itemName = "magic sheild units effected" Then PictureBox1.Image = My.Resources.magic_sheild
 
         '=========================================================
         '            Let's Check Out The Day
@@ -336,12 +336,12 @@ Public Class Form1
             ' Val". Within a matched section, an item with no branch leaves Label3 holding the
             ' previous item's default, so each item added for these sections needs a branch here.
             If section = "Grow_Rates" Then
-                If stmp.Contains("tree") Then
+                If itemName.Contains("tree") Then
                     Label3.Text = "Default Value: 2"
                 End If
             End If
             If section = "Wood_Ammounts" Then
-                If stmp.Contains("tree") Then
+                If itemName.Contains("tree") Then
                     Label3.Text = "Default Value: 400"
                 End If
             End If
@@ -350,43 +350,43 @@ Public Class Form1
                 '=====================================================================================
                 '                   Ranges
                 '=====================================================================================
-                If stmp = "blast" Then
+                If itemName = "blast" Then
                     Label3.Text = "Default Value: 3072"
-                ElseIf stmp = "angle of death" Then
+                ElseIf itemName = "angle of death" Then
                     Label3.Text = "Default Value: 3072"
-                ElseIf stmp = "volcano" Then
+                ElseIf itemName = "volcano" Then
                     Label3.Text = "Default Value: 3072"
-                ElseIf stmp = "convert" Then
+                ElseIf itemName = "convert" Then
                     Label3.Text = "Default Value: 8192"
-                ElseIf stmp = "hypnosis" Then
+                ElseIf itemName = "hypnosis" Then
                     Label3.Text = "Default Value: 4096"
-                ElseIf stmp = "erosion" Then
+                ElseIf itemName = "erosion" Then
                     Label3.Text = "Default Value: 4036"
-                ElseIf stmp = "earthquake" Then
+                ElseIf itemName = "earthquake" Then
                     Label3.Text = "Default Value: 4036"
-                ElseIf stmp = "flatten" Then
+                ElseIf itemName = "flatten" Then
                     Label3.Text = "Default Value: 4036"
-                ElseIf stmp = "lightning" Then
+                ElseIf itemName = "lightning" Then
                     Label3.Text = "Default Value: 6144"
-                ElseIf stmp = "tornado" Then
+                ElseIf itemName = "tornado" Then
                     Label3.Text = "Default Value: 4096"
-                ElseIf stmp = "firestorm" Then
+                ElseIf itemName = "firestorm" Then
                     Label3.Text = "Default Value: 4096"
-                ElseIf stmp = "swamp" Then
+                ElseIf itemName = "swamp" Then
                     Label3.Text = "Default Value: 6144"
-                ElseIf stmp = "landbridge" Then
+                ElseIf itemName = "landbridge" Then
                     Label3.Text = "Default Value: 5120"
-                ElseIf stmp = "swarm" Then
+                ElseIf itemName = "swarm" Then
                     Label3.Text = "Default Value: 6144"
-                ElseIf stmp = "invisibillity" Then
+                ElseIf itemName = "invisibillity" Then
                     Label3.Text = "Default Value: 4096"
-                ElseIf stmp = "magic sheild" Then
+                ElseIf itemName = "magic sheild" Then
                     Label3.Text = "Default Value: 4096"
-                ElseIf stmp = "bloodlust" Then
+                ElseIf itemName = "bloodlust" Then
                     Label3.Text = "Default Value: 4096"
-                ElseIf stmp = "teleport" Then
+                ElseIf itemName = "teleport" Then
                     Label3.Text = "Default Value: 65536"
-                ElseIf stmp = "ghost army" Then
+                ElseIf itemName = "ghost army" Then
                     Label3.Text = "Default Value: 4096"
                 End If
             End If
@@ -395,41 +395,41 @@ Public Class Form1
                 '=====================================================================================
                 '                   Mana Requirments
                 '=====================================================================================
-                If stmp = "blast" Then
+                If itemName = "blast" Then
                     Label3.Text = "Default Value: 10000"
-                ElseIf stmp = "angle of death" Then
+                ElseIf itemName = "angle of death" Then
                     Label3.Text = "Default Value: 510000"
-                ElseIf stmp = "volcano" Then
+                ElseIf itemName = "volcano" Then
                     Label3.Text = "Default Value: 800000"
-                ElseIf stmp = "convert" Then
+                ElseIf itemName = "convert" Then
                     Label3.Text = "Default Value: 10000"
-                ElseIf stmp = "hypnosis" Then
+                ElseIf itemName = "hypnosis" Then
                     Label3.Text = "Default Value: 85000"
-                ElseIf stmp = "erosion" Then
+                ElseIf itemName = "erosion" Then
                     Label3.Text = "Default Value: 210000"
-                ElseIf stmp = "earthquake" Then
+                ElseIf itemName = "earthquake" Then
                     Label3.Text = "Default Value: 175000"
-                ElseIf stmp = "flatten" Then
+                ElseIf itemName = "flatten" Then
                     Label3.Text = "Default Value: 125000"
-                ElseIf stmp = "lightning" Then
+                ElseIf itemName = "lightning" Then
                     Label3.Text = "Default Value: 80000"
-                ElseIf stmp = "tornado" Then
+                ElseIf itemName = "tornado" Then
                     Label3.Text = "Default Value: 90000"
-                ElseIf stmp = "firestorm" Then
+                ElseIf itemName = "firestorm" Then
                     Label3.Text = "Default Value: 400000"
-                ElseIf stmp = "swamp" Then
+                ElseIf itemName = "swamp" Then
                     Label3.Text = "Default Value: 100000"
-                ElseIf stmp = "landbridge" Then
+                ElseIf itemName = "landbridge" Then
                     Label3.Text = "Default Value: 70000"
-                ElseIf stmp = "swarm" Then
+                ElseIf itemName = "swarm" Then
                     Label3.Text = "Default Value: 40000"
-                ElseIf stmp = "invisibillity" Then
+                ElseIf itemName = "invisibillity" Then
                     Label3.Text = "Default Value: 50000"
-                ElseIf stmp = "magic sheild" Then
+                ElseIf itemName = "magic sheild" Then
                     Label3.Text = "Default Value: 60000"
-                ElseIf stmp = "teleport" Then
+                ElseIf itemName = "teleport" Then
                     Label3.Text = "Default Value: 65536"
-                ElseIf stmp = "ghost army" Then
+                ElseIf itemName = "ghost army" Then
                     Label3.Text = "Default Value: 18000"
                 End If
             End If
@@ -439,45 +439,45 @@ Public Class Form1
                 '=====================================================================================
                 '                   Charge Time
                 '=====================================================================================
-                If stmp = "blast" Then
+                If itemName = "blast" Then
                     Label3.Text = "Default Value: 30"
-                ElseIf stmp = "angle of death" Then
+                ElseIf itemName = "angle of death" Then
                     Label3.Text = "Default Value: 300"
-                ElseIf stmp = "volcano" Then
+                ElseIf itemName = "volcano" Then
                     Label3.Text = "Default Value: 300"
-                ElseIf stmp = "convert" Then
+                ElseIf itemName = "convert" Then
                     Label3.Text = "Default Value: 300"
-                ElseIf stmp = "hypnosis" Then
+                ElseIf itemName = "hypnosis" Then
                     Label3.Text = "Default Value: 240"
-                ElseIf stmp = "erosion" Then
+                ElseIf itemName = "erosion" Then
                     Label3.Text = "Default Value: 240"
-                ElseIf stmp = "earthquake" Then
+                ElseIf itemName = "earthquake" Then
                     Label3.Text = "Default Value: 240"
-                ElseIf stmp = "flatten" Then
+                ElseIf itemName = "flatten" Then
                     Label3.Text = "Default Value: 240"
-                ElseIf stmp = "lightning" Then
+                ElseIf itemName = "lightning" Then
                     Label3.Text = "Default Value: 180"
-                ElseIf stmp = "tornado" Then
+                ElseIf itemName = "tornado" Then
                     Label3.Text = "Default Value: 180"
-                ElseIf stmp = "firestorm" Then
+                ElseIf itemName = "firestorm" Then
                     Label3.Text = "Default Value: 180"
-                ElseIf stmp = "swamp" Then
+                ElseIf itemName = "swamp" Then
                     Label3.Text = "Default Value: 180"
-                ElseIf stmp = "landbridge" Then
+                ElseIf itemName = "landbridge" Then
                     Label3.Text = "Default Value: 180"
-                ElseIf stmp = "swarm" Then
+                ElseIf itemName = "swarm" Then
                     Label3.Text = "Default Value: 45"
-                ElseIf stmp = "invisibillity" Then
+                ElseIf itemName = "invisibillity" Then
                     Label3.Text = "Default Value: 120"
-                ElseIf stmp = "magic sheild" Then
+                ElseIf itemName = "magic sheild" Then
                     Label3.Text = "Default Value: 120"
-                ElseIf stmp = "teleport" Then
+                ElseIf itemName = "teleport" Then
                     Label3.Text = "Default Value: 120"
-                ElseIf stmp = "ghost army" Then
+                ElseIf itemName = "ghost army" Then
                     Label3.Text = "Default Value: 60"
-                ElseIf stmp = "teleport" Then
+                ElseIf itemName = "teleport" Then
                     Label3.Text = "Default Value: 120"
-                ElseIf stmp = "armageddon" Then
+                ElseIf itemName = "armageddon" Then
                     Label3.Text = "Default Value: 60"
                 End If
             End If
@@ -485,45 +485,45 @@ Public Class Form1
                 '=====================================================================================
                 '                   Max ammount of a spell avalaible
                 '=====================================================================================
-                If stmp = "blast" Then
+                If itemName = "blast" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "angle of death" Then
+                ElseIf itemName = "angle of death" Then
                     Label3.Text = "Default Value: 1"
-                ElseIf stmp = "volcano" Then
+                ElseIf itemName = "volcano" Then
                     Label3.Text = "Default Value: 1"
-                ElseIf stmp = "convert" Then
+                ElseIf itemName = "convert" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "hypnosis" Then
+                ElseIf itemName = "hypnosis" Then
                     Label3.Text = "Default Value: 3"
-                ElseIf stmp = "erosion" Then
+                ElseIf itemName = "erosion" Then
                     Label3.Text = "Default Value: 2"
-                ElseIf stmp = "earthquake" Then
+                ElseIf itemName = "earthquake" Then
                     Label3.Text = "Default Value: 2"
-                ElseIf stmp = "flatten" Then
+                ElseIf itemName = "flatten" Then
                     Label3.Text = "Default Value: 3"
-                ElseIf stmp = "lightning" Then
+                ElseIf itemName = "lightning" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "tornado" Then
+                ElseIf itemName = "tornado" Then
                     Label3.Text = "Default Value: 3"
-                ElseIf stmp = "firestorm" Then
+                ElseIf itemName = "firestorm" Then
                     Label3.Text = "Default Value: 2"
-                ElseIf stmp = "swamp" Then
+                ElseIf itemName = "swamp" Then
                     Label3.Text = "Default Value: 3"
-                ElseIf stmp = "landbridge" Then
+                ElseIf itemName = "landbridge" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "swarm" Then
+                ElseIf itemName = "swarm" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "invisibillity" Then
+                ElseIf itemName = "invisibillity" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "magic sheild" Then
+                ElseIf itemName = "magic sheild" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "bloodlust" Then
+                ElseIf itemName = "bloodlust" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "ghost army" Then
+                ElseIf itemName = "ghost army" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "teleport" Then
+                ElseIf itemName = "teleport" Then
                     Label3.Text = "Default Value: 4"
-                ElseIf stmp = "armageddon" Then
+                ElseIf itemName = "armageddon" Then
                     Label3.Text = "Default Value: 1"
                 End If
             End If
